@@ -29,9 +29,8 @@ Public Class Form1
         Dim objReader As ResXResourceSet
 
         ' Both names are resolved against the current working directory, not the executable's
-        ' folder. Windows file names are case-insensitive, so the two spellings open the same
-        ' file.
-        If File.Exists("resources.resx") Then
+        ' folder.
+        If File.Exists("Resources.resx") Then
             objReader = New ResXResourceSet("Resources.resx")
 
             strSoftwareName = objReader.GetString("txtName")
