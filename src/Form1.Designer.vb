@@ -238,7 +238,7 @@ Partial Class Form1
         Me.lblProfitMargin.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblProfitMargin.Location = New System.Drawing.Point(195, 166)
         Me.lblProfitMargin.Name = "lblProfitMargin"
-        Me.lblProfitMargin.Size = New System.Drawing.Size(119, 17)
+        Me.lblProfitMargin.Size = New System.Drawing.Size(119, 20)
         Me.lblProfitMargin.TabIndex = 41
         Me.lblProfitMargin.Text = "0%"
         Me.lblProfitMargin.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -266,7 +266,7 @@ Partial Class Form1
         Me.lblNetProfit.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblNetProfit.Location = New System.Drawing.Point(195, 133)
         Me.lblNetProfit.Name = "lblNetProfit"
-        Me.lblNetProfit.Size = New System.Drawing.Size(119, 17)
+        Me.lblNetProfit.Size = New System.Drawing.Size(119, 20)
         Me.lblNetProfit.TabIndex = 39
         Me.lblNetProfit.Text = "$0"
         Me.lblNetProfit.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -285,7 +285,7 @@ Partial Class Form1
         Me.lblAdvertisingCost.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAdvertisingCost.Location = New System.Drawing.Point(195, 100)
         Me.lblAdvertisingCost.Name = "lblAdvertisingCost"
-        Me.lblAdvertisingCost.Size = New System.Drawing.Size(119, 17)
+        Me.lblAdvertisingCost.Size = New System.Drawing.Size(119, 20)
         Me.lblAdvertisingCost.TabIndex = 37
         Me.lblAdvertisingCost.Text = "$0"
         Me.lblAdvertisingCost.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -313,7 +313,7 @@ Partial Class Form1
         Me.lblNumberOfCustomers.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblNumberOfCustomers.Location = New System.Drawing.Point(195, 67)
         Me.lblNumberOfCustomers.Name = "lblNumberOfCustomers"
-        Me.lblNumberOfCustomers.Size = New System.Drawing.Size(119, 17)
+        Me.lblNumberOfCustomers.Size = New System.Drawing.Size(119, 20)
         Me.lblNumberOfCustomers.TabIndex = 35
         Me.lblNumberOfCustomers.Text = "0"
         Me.lblNumberOfCustomers.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -323,7 +323,7 @@ Partial Class Form1
         Me.lblNumberOfLeads.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblNumberOfLeads.Location = New System.Drawing.Point(195, 34)
         Me.lblNumberOfLeads.Name = "lblNumberOfLeads"
-        Me.lblNumberOfLeads.Size = New System.Drawing.Size(119, 17)
+        Me.lblNumberOfLeads.Size = New System.Drawing.Size(119, 20)
         Me.lblNumberOfLeads.TabIndex = 33
         Me.lblNumberOfLeads.Text = "0"
         Me.lblNumberOfLeads.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -708,7 +708,7 @@ Partial Class Form1
         Me.lblYourTotalProfitFromInterest.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblYourTotalProfitFromInterest.Location = New System.Drawing.Point(260, 133)
         Me.lblYourTotalProfitFromInterest.Name = "lblYourTotalProfitFromInterest"
-        Me.lblYourTotalProfitFromInterest.Size = New System.Drawing.Size(119, 17)
+        Me.lblYourTotalProfitFromInterest.Size = New System.Drawing.Size(119, 20)
         Me.lblYourTotalProfitFromInterest.TabIndex = 39
         Me.lblYourTotalProfitFromInterest.Text = "$0"
         Me.lblYourTotalProfitFromInterest.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -727,7 +727,7 @@ Partial Class Form1
         Me.lblHowMuchMoneyYouWillInvest.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblHowMuchMoneyYouWillInvest.Location = New System.Drawing.Point(260, 100)
         Me.lblHowMuchMoneyYouWillInvest.Name = "lblHowMuchMoneyYouWillInvest"
-        Me.lblHowMuchMoneyYouWillInvest.Size = New System.Drawing.Size(119, 17)
+        Me.lblHowMuchMoneyYouWillInvest.Size = New System.Drawing.Size(119, 20)
         Me.lblHowMuchMoneyYouWillInvest.TabIndex = 37
         Me.lblHowMuchMoneyYouWillInvest.Text = "$0"
         Me.lblHowMuchMoneyYouWillInvest.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -755,7 +755,7 @@ Partial Class Form1
         Me.lblAnnualContributionTotal.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAnnualContributionTotal.Location = New System.Drawing.Point(260, 67)
         Me.lblAnnualContributionTotal.Name = "lblAnnualContributionTotal"
-        Me.lblAnnualContributionTotal.Size = New System.Drawing.Size(119, 17)
+        Me.lblAnnualContributionTotal.Size = New System.Drawing.Size(119, 20)
         Me.lblAnnualContributionTotal.TabIndex = 35
         Me.lblAnnualContributionTotal.Text = "$0"
         Me.lblAnnualContributionTotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -765,7 +765,7 @@ Partial Class Form1
         Me.lblSuggestedMonthlyContribution.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSuggestedMonthlyContribution.Location = New System.Drawing.Point(260, 34)
         Me.lblSuggestedMonthlyContribution.Name = "lblSuggestedMonthlyContribution"
-        Me.lblSuggestedMonthlyContribution.Size = New System.Drawing.Size(119, 17)
+        Me.lblSuggestedMonthlyContribution.Size = New System.Drawing.Size(119, 20)
         Me.lblSuggestedMonthlyContribution.TabIndex = 33
         Me.lblSuggestedMonthlyContribution.Text = "$0"
         Me.lblSuggestedMonthlyContribution.TextAlign = System.Drawing.ContentAlignment.MiddleRight
