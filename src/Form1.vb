@@ -212,10 +212,26 @@ Public Class Form1
 
     End Sub
 
+    ' The input boxes whose text is kept between runs, in the order of the lines of Settings.txt.
+    Private Function SettingsBoxes() As TextBox()
+        Return {txtRevenueGoal, txtAvgSalesPrice, txtConversionRate, txtCostPerLead, txtAdSpend, txtAdViews, txtAdClicks, txtOrdersFromAds, txtRevenueFromAds, txtSavingsGoal, txtStartingBalance, txtAnnualInterestRate, txtTimeToGrow}
+    End Function
+
     Private Sub SaveSettings()
+
+        File.WriteAllLines(strProgramDataFolder & "\Settings.txt", SettingsBoxes().Select(Function(txtBox) txtBox.Text))
 
     End Sub
     Private Sub RestoreSettings()
+
+        ' A first start has no settings file yet and keeps the empty boxes.
+        If File.Exists(strProgramDataFolder & "\Settings.txt") Then
+            Dim strLines() As String = File.ReadAllLines(strProgramDataFolder & "\Settings.txt")
+            Dim txtBoxes() As TextBox = SettingsBoxes()
+            For i = 0 To txtBoxes.Length - 1
+                txtBoxes(i).Text = strLines(i)
+            Next
+        End If
 
     End Sub
 

@@ -150,6 +150,27 @@ Public Class Form1Tests
         Assert.True(File.Exists(strLink & ".clicked"))
     End Sub
 
+    Private Shared ReadOnly strSettingsFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Finance Equalizer", "Settings.txt")
+
+    <Fact>
+    Public Sub Settings_InputsOfTheThreeTabsReachANewForm1()
+        File.Delete(strSettingsFile)
+        Dim frm = ShowForm1()
+        Find(frm, "txtAdSpend").Text = "500"
+        Find(frm, "txtTimeToGrow").Text = "3"
+
+        Calculate(frm, "btnCalculate_ProfitCalculator", "txtRevenueGoal", "10000", "txtAvgSalesPrice", "50", "txtConversionRate", "2", "txtCostPerLead", "0.5")
+
+        Assert.Equal({"10000", "0.5", "500", "3"}, Texts(ShowForm1(), "txtRevenueGoal", "txtCostPerLead", "txtAdSpend", "txtTimeToGrow"))
+    End Sub
+
+    <Fact>
+    Public Sub Settings_AFirstStartHasEmptyBoxes()
+        File.Delete(strSettingsFile)
+
+        Assert.All(Texts(ShowForm1(), "txtRevenueGoal", "txtAdSpend", "txtTimeToGrow"), Sub(t) Assert.Equal("", t))
+    End Sub
+
     <Fact>
     Public Sub ExtractFileFromResource_WritesTheResourceBytesToAFile()
         Dim strFile = Path.GetTempFileName()
