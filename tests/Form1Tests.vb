@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Finance_Equalizer
-
 ' Drives Form1 as the program does: shown, its boxes filled by name, its tab selected and its
 ' buttons clicked. Form1_FormClosing ends the process, so no test closes a Form1.
 Public Class Form1Tests
@@ -40,7 +37,7 @@ Public Class Form1Tests
             Sub()
                 For Each dlg In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
                     said.Add(dlg.Text)
-                    Dim msg = dlg.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    Dim msg = dlg.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                     If msg IsNot Nothing Then said.Add(msg.GetValue(dlg))
                     said.AddRange(dlg.Controls.Cast(Of Control).Select(Function(c) c.Text))
                     dlg.Close()
@@ -142,7 +139,7 @@ Public Class Form1Tests
         Assert.Equal(728 + 15, picRightAd.Left)
         Assert.Equal(728 + 15 + 160 + 15 + 10, frm.Width)
 
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(picRightAd, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picRightAd, {EventArgs.Empty})
         Dim dtmWaitUntil = Now.AddSeconds(10)
         Do Until File.Exists(strLink & ".clicked") Or Now > dtmWaitUntil
             Threading.Thread.Sleep(100)
