@@ -3,6 +3,7 @@
 Public Class Form1Tests
 
     Private Shared ReadOnly strOutputFolder As String = AppDomain.CurrentDomain.BaseDirectory
+    Private Shared ReadOnly strSettingsFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Finance Equalizer", "Settings.txt")
 
     ' Opens a Form1 that reads Resources.resx from strFolder, the program's working directory.
     Private Shared Function ShowForm1(Optional strFolder As String = Nothing) As Form1
@@ -146,8 +147,6 @@ Public Class Form1Tests
         Loop
         Assert.True(File.Exists(strLink & ".clicked"))
     End Sub
-
-    Private Shared ReadOnly strSettingsFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Finance Equalizer", "Settings.txt")
 
     <Fact>
     Public Sub Settings_InputsOfTheThreeTabsReachANewForm1()
