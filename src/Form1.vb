@@ -375,18 +375,21 @@ Public Class Form1
         Try
 
             decStartingAmount = txtStartingBalance.Text
-            ' Rounding to two places after dividing by 100 keeps only whole percents: 5.25 becomes
-            ' 0.0525, then 0.05.
-            decAnnualInterestRate = Math.Round(CDec(txtAnnualInterestRate.Text) / 100, 2)
+            ' The rate in percent as a fraction: 5.25 becomes 0.0525.
+            decAnnualInterestRate = CDec(txtAnnualInterestRate.Text) / 100
             intYearsToSave = CInt(txtTimeToGrow.Text)
             intNumberOfPayments = intYearsToSave * 12
             decFutureValue = CDec(txtSavingsGoal.Text)
             ' Monthly payment from the annuity future-value formula, with r = annual rate / 12 and
             ' n = months: r*(FV - PV*(1+r)^n)/((1+r)^n - 1). Example: goal 12,000, start 0, 12%, 1
             ' year gives r 0.01, (1.01)^12 ≈ 1.1268, payment ≈ 946.19. Math.Pow makes the result
-            ' Double. A 0% rate or 0 years gives NaN or Infinity, which cannot be assigned to a
-            ' Decimal and lands in the Catch.
-            decRecurringPaymentPerMonth = decAnnualInterestRate / 12 * (decFutureValue - decStartingAmount * Math.Pow(1 + decAnnualInterestRate / 12, intNumberOfPayments)) / (Math.Pow(1 + decAnnualInterestRate / 12, intNumberOfPayments) - 1)
+            ' Double. At a 0% rate the payment is the goal less the start, spread over the months.
+            ' 0 years divides by zero, which lands in the Catch.
+            If decAnnualInterestRate = 0 Then
+                decRecurringPaymentPerMonth = (decFutureValue - decStartingAmount) / intNumberOfPayments
+            Else
+                decRecurringPaymentPerMonth = decAnnualInterestRate / 12 * (decFutureValue - decStartingAmount * Math.Pow(1 + decAnnualInterestRate / 12, intNumberOfPayments)) / (Math.Pow(1 + decAnnualInterestRate / 12, intNumberOfPayments) - 1)
+            End If
             decRecurringPaymentPerMonth = Math.Round(decRecurringPaymentPerMonth, 2)
 
             lblSuggestedMonthlyContribution.Text = "$" & String.Format("{0:n}", decRecurringPaymentPerMonth)

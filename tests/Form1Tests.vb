@@ -91,16 +91,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SavingsCalculator_ShowsMonthlyContributionAndReportsAZeroRate()
+    Public Sub SavingsCalculator_ShowsMonthlyContributionAndReportsZeroYears()
         Dim frm = ShowForm1()
         Dim strResults = {"lblSuggestedMonthlyContribution", "lblAnnualContributionTotal", "lblHowMuchMoneyYouWillInvest", "lblYourTotalProfitFromInterest"}
 
         Calculate(frm, "btnCalculate_SavingsCalculator", "txtSavingsGoal", "12000", "txtStartingBalance", "0", "txtAnnualInterestRate", "12", "txtTimeToGrow", "1")
         Assert.Equal({"$946.19", "$11,354.28", "$11,354.28", "$645.72"}, Texts(frm, strResults))
 
-        Dim said = Calculate(frm, "btnCalculate_SavingsCalculator", "txtAnnualInterestRate", "0")
+        ' A fractional rate is used as it is, not rounded to 5%.
+        Calculate(frm, "btnCalculate_SavingsCalculator", "txtAnnualInterestRate", "5.25")
+        Assert.Equal("$976.17", Find(frm, "lblSuggestedMonthlyContribution").Text)
+
+        Dim said = Calculate(frm, "btnCalculate_SavingsCalculator", "txtTimeToGrow", "0")
         Assert.Contains("An error has occured, please enter valid numbers.", said)
-        Assert.Equal({"$946.19", "$11,354.28", "$11,354.28", "$645.72"}, Texts(frm, strResults))
+        Assert.Equal("$976.17", Find(frm, "lblSuggestedMonthlyContribution").Text)
     End Sub
 
     <Fact>
