@@ -203,8 +203,8 @@ Public Class Form1
             Me.lblNetProfit.Text = "$" & String.Format("{0:n}", decNetProfit)
             Me.lblProfitMargin.Text = String.Format("{0:n0}", intProfitMargin) & "%"
             ' Drops zero cents: "$1,200.00" becomes "$1,200".
-            Me.lblAdvertisingCost.Text = Replace(Me.lblAdvertisingCost.Text, ".00", "")
-            Me.lblNetProfit.Text = Replace(Me.lblNetProfit.Text, ".00", "")
+            Me.lblAdvertisingCost.Text = Replace(Me.lblAdvertisingCost.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+            Me.lblNetProfit.Text = Replace(Me.lblNetProfit.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
 
         Catch ex As Exception
             MsgBox("An error has occured, please enter valid numbers.", 0 + 16, Text)
@@ -332,11 +332,11 @@ Public Class Form1
         lblCTR.Text = String.Format("{0:n}", Math.Round(CInt(txtAdClicks.Text) / CInt(txtAdViews.Text) * 100, 2)) & "%"
         lblCR.Text = String.Format("{0:n}", Math.Round(CInt(txtOrdersFromAds.Text) / CInt(txtAdClicks.Text) * 100, 2)) & "%"
 
-        lblCPC.Text = Replace(lblCPC.Text, ".00", "")
-        lblROI.Text = Replace(lblROI.Text, ".00", "")
-        lblCPO.Text = Replace(lblCPO.Text, ".00", "")
-        lblCTR.Text = Replace(lblCTR.Text, ".00", "")
-        lblCR.Text = Replace(lblCR.Text, ".00", "")
+        lblCPC.Text = Replace(lblCPC.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+        lblROI.Text = Replace(lblROI.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+        lblCPO.Text = Replace(lblCPO.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+        lblCTR.Text = Replace(lblCTR.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+        lblCR.Text = Replace(lblCR.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
 
     End Sub
 
@@ -399,10 +399,10 @@ Public Class Form1
             ' goal. Example: 946.19 * 12 = 11,354.28 invested, 645.72 interest.
             lblYourTotalProfitFromInterest.Text = "$" & String.Format("{0:n}", decFutureValue - (decRecurringPaymentPerMonth * intNumberOfPayments + decStartingAmount))
 
-            lblSuggestedMonthlyContribution.Text = Replace(lblSuggestedMonthlyContribution.Text, ".00", "")
-            lblAnnualContributionTotal.Text = Replace(lblAnnualContributionTotal.Text, ".00", "")
-            lblHowMuchMoneyYouWillInvest.Text = Replace(lblHowMuchMoneyYouWillInvest.Text, ".00", "")
-            lblYourTotalProfitFromInterest.Text = Replace(lblYourTotalProfitFromInterest.Text, ".00", "")
+            lblSuggestedMonthlyContribution.Text = Replace(lblSuggestedMonthlyContribution.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+            lblAnnualContributionTotal.Text = Replace(lblAnnualContributionTotal.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+            lblHowMuchMoneyYouWillInvest.Text = Replace(lblHowMuchMoneyYouWillInvest.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
+            lblYourTotalProfitFromInterest.Text = Replace(lblYourTotalProfitFromInterest.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
 
         Catch ex As Exception
             MsgBox("An error has occured, please enter valid numbers.", 0 + 16, Text)

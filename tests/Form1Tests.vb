@@ -77,6 +77,16 @@ Public Class Form1Tests
         Dim said = Calculate(frm, "btnCalculate_ProfitCalculator", "txtRevenueGoal", "20000", "txtConversionRate", "two")
         Assert.Contains("Please enter a valid number for Conversion Rate", said)
         Assert.Equal({"10,000", "200", "$5,000", "$5,000", "50%"}, Texts(frm, strResults))
+
+        ' Only the zero cents go where the dot groups thousands.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Calculate(frm, "btnCalculate_ProfitCalculator", "txtRevenueGoal", "10000", "txtConversionRate", "2", "txtCostPerLead", "0,5")
+            Assert.Equal({"$5.000", "$5.000"}, Texts(frm, "lblAdvertisingCost", "lblNetProfit"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
