@@ -308,10 +308,10 @@ Public Class Form1
 
         SaveSettings()
 
-        ' CInt rounds each input to a whole number before dividing, and "/" is floating-point, so
-        ' zero clicks yields Infinity or NaN text rather than an exception. This handler has no
-        ' Try, so input outside Integer range raises out of it.
-        lblCPC.Text = "$" & String.Format("{0:n}", Math.Round(CInt(txtAdSpend.Text) / CInt(txtAdClicks.Text), 2))
+        ' Amounts keep their cents (CDbl); CInt rounds each count to a whole number. "/" is
+        ' floating-point, so zero clicks yields Infinity or NaN text rather than an exception. This
+        ' handler has no Try, so a count outside Integer range raises out of it.
+        lblCPC.Text = "$" & String.Format("{0:n}", Math.Round(CDbl(txtAdSpend.Text) / CInt(txtAdClicks.Text), 2))
 
         ' Pads a one-digit fraction to two digits, e.g. "$1.5" to "$1.50".
         If InStr(lblCPC.Text, ".") > 0 And InStr(lblCPC.Text, ".") = Len(lblCPC.Text) - 1 Then
@@ -319,9 +319,9 @@ Public Class Form1
         End If
         ' ROI = (revenue - spend) / spend * 100, rounded to a whole percent: spend 500 and revenue
         ' 1,500 give 200%.
-        lblROI.Text = String.Format("{0:n}", Math.Round((CInt(txtRevenueFromAds.Text) - CInt(txtAdSpend.Text)) / CInt(txtAdSpend.Text) * 100, 0)) & "%"
+        lblROI.Text = String.Format("{0:n}", Math.Round((CDbl(txtRevenueFromAds.Text) - CDbl(txtAdSpend.Text)) / CDbl(txtAdSpend.Text) * 100, 0)) & "%"
 
-        lblCPO.Text = "$" & String.Format("{0:n}", Math.Round(CInt(txtAdSpend.Text) / CInt(txtOrdersFromAds.Text), 2))
+        lblCPO.Text = "$" & String.Format("{0:n}", Math.Round(CDbl(txtAdSpend.Text) / CInt(txtOrdersFromAds.Text), 2))
 
         If InStr(lblCPO.Text, ".") > 0 And InStr(lblCPO.Text, ".") = Len(lblCPO.Text) - 1 Then
             lblCPO.Text = lblCPO.Text & "0"
