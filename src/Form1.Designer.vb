@@ -26,7 +26,7 @@ Partial Class Form1
         Me.btnCalculate_ProfitCalculator = New System.Windows.Forms.Button()
         Me.txtRevenueGoal = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -55,7 +55,7 @@ Partial Class Form1
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtConversionRate = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.lblMainFolder = New System.Windows.Forms.Label()
+        Me.lblRevenueGoal = New System.Windows.Forms.Label()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
@@ -136,7 +136,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(7, 2, 0, 2)
@@ -144,12 +144,12 @@ Partial Class Form1
         Me.MenuStrip1.TabIndex = 413
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'OptionsToolStripMenuItem
+        'FileToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
-        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
-        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.OptionsToolStripMenuItem.Text = "File"
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem.Text = "File"
         '
         'ExitToolStripMenuItem
         '
@@ -379,14 +379,14 @@ Partial Class Form1
         Me.Label2.TabIndex = 15
         Me.Label2.Text = "Conversion Rate:"
         '
-        'lblMainFolder
+        'lblRevenueGoal
         '
-        Me.lblMainFolder.AutoSize = True
-        Me.lblMainFolder.Location = New System.Drawing.Point(222, 36)
-        Me.lblMainFolder.Name = "lblMainFolder"
-        Me.lblMainFolder.Size = New System.Drawing.Size(104, 17)
-        Me.lblMainFolder.TabIndex = 11
-        Me.lblMainFolder.Text = "Revenue Goal:"
+        Me.lblRevenueGoal.AutoSize = True
+        Me.lblRevenueGoal.Location = New System.Drawing.Point(222, 36)
+        Me.lblRevenueGoal.Name = "lblRevenueGoal"
+        Me.lblRevenueGoal.Size = New System.Drawing.Size(104, 17)
+        Me.lblRevenueGoal.TabIndex = 11
+        Me.lblRevenueGoal.Text = "Revenue Goal:"
         '
         'TabControl1
         '
@@ -403,7 +403,7 @@ Partial Class Form1
         'TabPage1
         '
         Me.TabPage1.BackColor = System.Drawing.SystemColors.Control
-        Me.TabPage1.Controls.Add(Me.lblMainFolder)
+        Me.TabPage1.Controls.Add(Me.lblRevenueGoal)
         Me.TabPage1.Controls.Add(Me.Label8)
         Me.TabPage1.Controls.Add(Me.txtRevenueGoal)
         Me.TabPage1.Controls.Add(Me.GroupBox1)
@@ -894,7 +894,7 @@ Partial Class Form1
     Friend WithEvents btnCalculate_ProfitCalculator As Button
     Friend WithEvents txtRevenueGoal As TextBox
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents OptionsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
@@ -912,7 +912,7 @@ Partial Class Form1
     Friend WithEvents Label3 As Label
     Friend WithEvents txtConversionRate As TextBox
     Friend WithEvents Label2 As Label
-    Friend WithEvents lblMainFolder As Label
+    Friend WithEvents lblRevenueGoal As Label
     Friend WithEvents Label11 As Label
     Friend WithEvents Label1 As Label
     Friend WithEvents lblNumberOfCustomers As Label
