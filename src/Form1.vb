@@ -46,7 +46,7 @@ Public Class Form1
 
             Text = strSoftwareName
         Else
-            MsgBox("Required RESX file is missing. The software will close.", 0 + 0, "Error")
+            MsgBox("Required RESX file is missing. The software will close.", vbOKOnly, "Error")
             KillApp()
         End If
 
@@ -139,25 +139,25 @@ Public Class Form1
 
     End Sub
 
-    Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate_ProfitCalculator.Click
+    Private Sub btnCalculate_ProfitCalculator_Click(sender As Object, e As EventArgs) Handles btnCalculate_ProfitCalculator.Click
 
         If IsNumeric(txtRevenueGoal.Text) = False Then
-            MsgBox("Please enter a valid number for Revenue Goal", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Revenue Goal", vbOKOnly, Text)
             txtRevenueGoal.Focus()
             Exit Sub
         End If
         If IsNumeric(txtAvgSalesPrice.Text) = False Then
-            MsgBox("Please enter a valid number for Average Sales Price", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Average Sales Price", vbOKOnly, Text)
             txtAvgSalesPrice.Focus()
             Exit Sub
         End If
         If IsNumeric(txtCostPerLead.Text) = False Then
-            MsgBox("Please enter a valid number for Cost Per Lead", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Cost Per Lead", vbOKOnly, Text)
             txtCostPerLead.Focus()
             Exit Sub
         End If
         If IsNumeric(txtConversionRate.Text) = False Then
-            MsgBox("Please enter a valid number for Conversion Rate", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Conversion Rate", vbOKOnly, Text)
             txtConversionRate.Focus()
             Exit Sub
         End If
@@ -207,7 +207,7 @@ Public Class Form1
             Me.lblNetProfit.Text = Replace(Me.lblNetProfit.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
 
         Catch ex As Exception
-            MsgBox("An error has occured, please enter valid numbers.", 0 + 16, Text)
+            MsgBox("An error has occured, please enter valid numbers.", vbOKOnly + vbCritical, Text)
         End Try
 
     End Sub
@@ -281,27 +281,27 @@ Public Class Form1
     Private Sub btnCalculate_ROICalculator_Click(sender As Object, e As EventArgs) Handles btnCalculate_ROICalculator.Click
 
         If IsNumeric(txtAdSpend.Text) = False Then
-            MsgBox("Please enter a valid number for Ad Spend", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Ad Spend", vbOKOnly, Text)
             txtAdSpend.Focus()
             Exit Sub
         End If
         If IsNumeric(txtAdViews.Text) = False Then
-            MsgBox("Please enter a valid number for Ad Views", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Ad Views", vbOKOnly, Text)
             txtAdViews.Focus()
             Exit Sub
         End If
         If IsNumeric(txtAdClicks.Text) = False Then
-            MsgBox("Please enter a valid number for Ad Clicks", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Ad Clicks", vbOKOnly, Text)
             txtAdClicks.Focus()
             Exit Sub
         End If
         If IsNumeric(txtOrdersFromAds.Text) = False Then
-            MsgBox("Please enter a valid number for Orders from Ads", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Orders from Ads", vbOKOnly, Text)
             txtOrdersFromAds.Focus()
             Exit Sub
         End If
         If IsNumeric(txtRevenueFromAds.Text) = False Then
-            MsgBox("Please enter a valid number for Revenue from Ads", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Revenue from Ads", vbOKOnly, Text)
             txtRevenueFromAds.Focus()
             Exit Sub
         End If
@@ -343,22 +343,22 @@ Public Class Form1
     Private Sub btnCalculate_SavingsCalculator_Click(sender As Object, e As EventArgs) Handles btnCalculate_SavingsCalculator.Click
 
         If IsNumeric(txtSavingsGoal.Text) = False Then
-            MsgBox("Please enter a valid number for Savings Goal", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Savings Goal", vbOKOnly, Text)
             txtSavingsGoal.Focus()
             Exit Sub
         End If
         If IsNumeric(txtStartingBalance.Text) = False Then
-            MsgBox("Please enter a valid number for Starting Balance", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Starting Balance", vbOKOnly, Text)
             txtStartingBalance.Focus()
             Exit Sub
         End If
         If IsNumeric(txtTimeToGrow.Text) = False Then
-            MsgBox("Please enter a valid number for Time to Grow", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Time to Grow", vbOKOnly, Text)
             txtTimeToGrow.Focus()
             Exit Sub
         End If
         If IsNumeric(txtAnnualInterestRate.Text) = False Then
-            MsgBox("Please enter a valid number for Annual Interest Rate", 0 + 0, Text)
+            MsgBox("Please enter a valid number for Annual Interest Rate", vbOKOnly, Text)
             txtAnnualInterestRate.Focus()
             Exit Sub
         End If
@@ -405,7 +405,7 @@ Public Class Form1
             lblYourTotalProfitFromInterest.Text = Replace(lblYourTotalProfitFromInterest.Text, NumberFormatInfo.CurrentInfo.NumberDecimalSeparator & "00", "")
 
         Catch ex As Exception
-            MsgBox("An error has occured, please enter valid numbers.", 0 + 16, Text)
+            MsgBox("An error has occured, please enter valid numbers.", vbOKOnly + vbCritical, Text)
         End Try
 
     End Sub
